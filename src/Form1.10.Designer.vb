@@ -1,0 +1,51 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ListBoxAUSTRIA As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxAZERBAIJAN As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxBANGLADESH As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxBELARUS As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxBELIZE As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxBENIN As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxBRAZIL As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxBULGARIA As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxANDORRA As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxARMENIA As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxAUSTRALIA As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxBAHRAIN As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxBELGIUM As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxBOLIVIA As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxBRUNEI As System.Windows.Forms.ListBox
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents ListBoxCAMBODIA As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxCAMEROON As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxCANADA As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxCHAD As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxCHILE As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxCHINA As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxCOLOMBIA As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxCONGO As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxCOSTARICA As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxCOTEDIVOIRE As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxCUBA As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxCYPRUS As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxCZECHREPUBLIC As System.Windows.Forms.ListBox
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents ListBoxDENMARK As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxDOMINICANREPUBLIC As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxEGYPT As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxELSALVADOR As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxESTONIA As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxFINLAND As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxFRANCE As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxGEORGIA As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxGERMANY As System.Windows.Forms.ListBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents ListBoxGREECE As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxGUATEMALA As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxHAITI As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxHONDURAS As System.Windows.Forms.ListBox
+End Class

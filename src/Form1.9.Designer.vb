@@ -1,0 +1,53 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents wmp As AxWMPLib.AxWindowsMediaPlayer
+    Friend WithEvents SRB As System.Windows.Forms.Button
+    Friend WithEvents ContextMenuSRB As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents APOLOToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BIH As System.Windows.Forms.Button
+    Friend WithEvents ContextMenuBIH As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents HRV As System.Windows.Forms.Button
+    Friend WithEvents ContextMenuHRV As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents MKD As System.Windows.Forms.Button
+    Friend WithEvents ContextMenuMKD As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents A1VESTIToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents A1METEOToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents A1SPORTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IRISTVToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SUTELToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TERAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VISTVToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MNE As System.Windows.Forms.Button
+    Friend WithEvents ContextMenuMNE As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents RTVINToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SVN As System.Windows.Forms.Button
+    Friend WithEvents ContextMenuSVN As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ATMTVToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PAPRIKAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PLAYTVToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NTVARENAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DIGITELTVToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents JUNGLETVToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MKTVSATToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents INTELTVToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TVSONCEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VOAMACEDONIANToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EXTRA As System.Windows.Forms.Button
+    Friend WithEvents ContextMenuEXTRA As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents VESTI24ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
+    Friend WithEvents ContextMenuNOTIFY As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents HELPToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EXITToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ABOUTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents ListBoxAFGHANISTAN As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxALBANIA As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxANTIGUAANDBARBUDA As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxARGENTINA As System.Windows.Forms.ListBox
+End Class
