@@ -1,0 +1,19 @@
+Public Class StartTests
+    Inherits ProgramTest
+
+    <Fact>
+    Public Sub MainWindowOpensWithTitleCountryListsAndClock()
+        Assert.Equal("EVVANO PLAYER V1.5", Form.Text)
+        Assert.True(Form.Visible)
+        Assert.Equal(110, Form.ComboBox1.Items.Count)
+        Assert.Contains("BARCELONA TV", Form.ListBoxSPAIN.Items.Cast(Of String)())
+        Assert.Equal(650, Form.Width)
+        Dim until = Now.AddSeconds(3)
+        Do While Form.ToolStripStatusLabel2.Text <> Now.ToString("dd.MM.yyyy tt") AndAlso Now < until
+            Application.DoEvents()
+        Loop
+        Assert.Equal(Now.ToString("dd.MM.yyyy tt"), Form.ToolStripStatusLabel2.Text)
+        Assert.Matches("^\d\d:\d\d:\d\d", Form.ToolStripStatusLabel1.Text)
+    End Sub
+
+End Class
