@@ -107,7 +107,7 @@ Partial Public Class Form1
             Label2.Text = "BAGDAD CHANNEL" & " : " & " : " & "IRAQ"
         End If
 
-        If ListBoxIRAQ.SelectedItem = "BELADI TV" Then
+        If ListBoxIRAQ.SelectedItem = "BALADI TV" Then
             Flash1.Movie = Chr(34)
             wmp.BringToFront()
             Button4.BringToFront()

@@ -258,7 +258,7 @@ Partial Public Class Form1
             wmp.URL = "http://tv-lists.example/extra/esp/PTVCordobaESP.asx?attredirects=0&d=1"
             Label2.Text = "PTV CORDOBA : : SPAIN"
         End If
-        If ListBoxSPAIN.SelectedItem = "RIBERA TELEVISIO" Then
+        If ListBoxSPAIN.SelectedItem = "RIBERO TELEVISIO" Then
             Flash1.Movie = Chr(34)
             wmp.BringToFront()
             Button4.BringToFront()

@@ -304,7 +304,7 @@ Partial Public Class Form1
 
         ' The list text tested here ends in "TV TV", while the caption below drops the repeated
         ' "TV". The test string must keep the list item's exact text whatever the caption says.
-        If ListBoxTURKEY.SelectedItem = "GTV GUNEY DOGU TV TV" Then
+        If ListBoxTURKEY.SelectedItem = "GTV GUNEY DOGU TV" Then
             Flash1.Movie = """"
             wmp.BringToFront()
             Button4.BringToFront()

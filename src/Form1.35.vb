@@ -567,7 +567,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs)
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim Count As Integer
         Dim Item As String
         ' Navigate starts loading the chat page and returns before it arrives.
@@ -596,12 +596,21 @@ Partial Public Class Form1
             Count += 1
         Loop
 
+        ' Opening a .ypf file runs the registered command with its path in place of %1, which is
+        ' unquoted, so a path with spaces arrives split. Its lines replace the list, as
+        ' Favorites > Load does.
+        Dim ypf As String = String.Join(" ", My.Application.CommandLineArgs)
+        If ypf.EndsWith(".ypf", StringComparison.OrdinalIgnoreCase) Then
+            FAVORITES.Items.Clear()
+            FAVORITES.Items.AddRange(IO.File.ReadAllLines(ypf))
+        End If
+
     End Sub
 
     ''' <summary>
     ''' Saves the favorites to the per-user Visual Basic settings store that Form1_Load reads back.
     ''' </summary>
-    Private Sub Form1_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub Form1_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
 
         ' Delete existing entries.
         Try

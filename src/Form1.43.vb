@@ -562,28 +562,28 @@ Partial Public Class Form1
         Flash1.Movie = "http://www.youtube.com/v/u2tBU6OIacM&feature=player_embedded&version=3"
     End Sub
 
-    Private Sub SECRETSOFTHESUNToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SECRETSOFTHESUNToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SECRETSOFTHESUNToolStripMenuItem.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "SECRETS OF THE SUN : : VIDEO"
         Flash1.Movie = "http://www.youtube.com/v/1VSKipGmdAkS&feature=player_embedded&version=3"
     End Sub
 
-    Private Sub MARSTHEREDPLANETToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub MARSTHEREDPLANETToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MARSTHEREDPLANETToolStripMenuItem.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "MARS: THE RED PLANET : : VIDEO"
         Flash1.Movie = "http://www.youtube.com/v/DWfPKO-QoLc&feature=player_embedded&version=3"
     End Sub
 
-    Private Sub THEMOONToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub THEMOONToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles THEMOONToolStripMenuItem.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "THE MOON : : VIDEO"
         Flash1.Movie = "http://www.youtube.com/v/x-EZ5iJgw20&feature=player_embedded&version=3"
     End Sub
 
-    Private Sub SPACESHIPEARTHToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SPACESHIPEARTHToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SPACESHIPEARTHToolStripMenuItem.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "SPACESHIP EARTH : : VIDEO"

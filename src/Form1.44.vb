@@ -7,7 +7,7 @@ Partial Public Class Form1
     ''' wmp keeps sounding behind the Flash video. The title is set before Movie so it already shows
     ''' while the SWF loads.
     ''' </summary>
-    Private Sub THEMOSTDANGEROUSPLACEINTHEUNIVERSEToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub THEMOSTDANGEROUSPLACEINTHEUNIVERSEToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles THEMOSTDANGEROUSPLACEINTHEUNIVERSEToolStripMenuItem.Click
         ' Stopping an idle or empty wmp has no effect, so this runs without checking the player's
         ' state.
         wmp.Ctlcontrols.stop()
@@ -19,70 +19,70 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub BEYONDTHEBIGBANGToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BEYONDTHEBIGBANGToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles BEYONDTHEBIGBANGToolStripMenuItem.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "BEYOND THE BIG BANG : : VIDEO"
         Flash1.Movie = "http://www.youtube.com/v/YIoKrL_8pt8&feature=player_embedded&version=3"
     End Sub
 
-    Private Sub ALIENMOONSToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ALIENMOONSToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ALIENMOONSToolStripMenuItem.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "ALIEN MOONS : : VIDEO"
         Flash1.Movie = "http://www.youtube.com/v/N8hu6qRs4KA&feature=player_embedded&version=3"
     End Sub
 
-    Private Sub ALIENGALAXIESToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ALIENGALAXIESToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ALIENGALAXIESToolStripMenuItem.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "ALIEN GALAXIES : : VIDEO"
         Flash1.Movie = "http://www.youtube.com/v/kQWw4v_1wmg&feature=player_embedded&version=3"
     End Sub
 
-    Private Sub ALIENPLANETSToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ALIENPLANETSToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ALIENPLANETSToolStripMenuItem.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "ALIEN PLANETS : : VIDEO"
         Flash1.Movie = "http://www.youtube.com/v/J8xq0ExOOQU&feature=player_embedded&version=3"
     End Sub
 
-    Private Sub MYSTERIESOFTHEMOONToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub MYSTERIESOFTHEMOONToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles MYSTERIESOFTHEMOONToolStripMenuItem.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "MYSTERIES OF THE MOON : : VIDEO"
         Flash1.Movie = "http://www.youtube.com/v/47ZlrnQUNhM&feature=player_embedded&version=3"
     End Sub
 
-    Private Sub CONSTELLATIONSToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub CONSTELLATIONSToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CONSTELLATIONSToolStripMenuItem.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "CONSTELLATIONS : : VIDEO"
         Flash1.Movie = "http://www.youtube.com/v/QUPjHRFmCEQ&feature=player_embedded&version=3"
     End Sub
 
-    Private Sub UNEXPLAINEDMYSTERIESToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub UNEXPLAINEDMYSTERIESToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles UNEXPLAINEDMYSTERIESToolStripMenuItem.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "UNEXPLAINED MYSTERIES : : VIDEO"
         Flash1.Movie = "http://www.youtube.com/v/tHJK77t_C-Q&feature=player_embedded&version=3"
     End Sub
 
-    Private Sub NEBULASToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub NEBULASToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles NEBULASToolStripMenuItem.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "NEBULAS : : VIDEO"
         Flash1.Movie = "http://www.youtube.com/v/NDY8BLIW2Bk&feature=player_embedded&version=3"
     End Sub
 
-    Private Sub GRAVITYToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub GRAVITYToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles GRAVITYToolStripMenuItem.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "GRAVITY : : VIDEO"
         Flash1.Movie = "http://www.youtube.com/v/YOcQn3EoQbg&feature=player_embedded&version=3"
     End Sub
 
-    Private Sub PARALLELUNIVERSESToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub PARALLELUNIVERSESToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles PARALLELUNIVERSESToolStripMenuItem.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "PARALLEL UNIVERSES : : VIDEO"
@@ -93,77 +93,77 @@ Partial Public Class Form1
     ''' From here on some handlers have numbered names rather than titles. The Label2 text is the
     ''' only place that says what each one plays, so keep it matched to the URL when editing.
     ''' </summary>
-    Private Sub ToolStripMenuItem113_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem113_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem113.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "STRANGEST THINGS : : VIDEO"
         Flash1.Movie = "http://www.youtube.com/v/Eci6_5XCF7Q&feature=player_embedded&version=3"
     End Sub
 
-    Private Sub ToolStripMenuItem114_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem114_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem114.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "EDGE OF SPACE : : VIDEO"
         Flash1.Movie = "http://www.youtube.com/v/fWqh9WBJT18&feature=player_embedded&version=3"
     End Sub
 
-    Private Sub ToolStripMenuItem115_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem115_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem115.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "SUPERNOVAS : : VIDEO"
         Flash1.Movie = "http://www.youtube.com/v/6yFppv8-Ues&feature=player_embedded&version=3"
     End Sub
 
-    Private Sub ToolStripMenuItem116_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem116_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem116.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "LIGHT SPEED : : VIDEO"
         Flash1.Movie = "http://www.youtube.com/v/K3uTwni_INQ&feature=player_embedded&version=3"
     End Sub
 
-    Private Sub ToolStripMenuItem117_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem117_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem117.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "DEATH STARS : : VIDEO"
         Flash1.Movie = "http://www.youtube.com/v/TfupsfJHzHs&feature=player_embedded&version=3"
     End Sub
 
-    Private Sub ToolStripMenuItem118_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem118_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem118.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "BIGGEST BLASTS : : VIDEO"
         Flash1.Movie = "http://www.youtube.com/v/Y4i5p8Fn1Zs&feature=player_embedded&version=3"
     End Sub
 
-    Private Sub ToolStripMenuItem119_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem119_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem119.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "THE HUNT FOR RINGED PLANETS : : VIDEO"
         Flash1.Movie = "http://www.youtube.com/v/IG_-SS9v-fI&feature=player_embedded&version=3"
     End Sub
 
-    Private Sub ToolStripMenuItem120_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem120_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem120.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "LIQUID UNIVERSE : : VIDEO"
         Flash1.Movie = "http://www.youtube.com/v/7nfSJQQ6DpI&feature=player_embedded&version=3"
     End Sub
 
-    Private Sub ToolStripMenuItem121_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem121_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem121.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "PULSARS AND QUASARS : : VIDEO"
         Flash1.Movie = "http://www.youtube.com/v/FOfozgqMmO0&feature=player_embedded&version=3"
     End Sub
 
-    Private Sub ToolStripMenuItem122_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem122_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem122.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "TIME TRAVEL : : VIDEO"
         Flash1.Movie = "http://www.youtube.com/v/6-CGhkiP5QI&feature=player_embedded&version=3"
     End Sub
 
-    Private Sub ToolStripMenuItem123_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem123_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem123.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "TOTAL ECLIPSE : : VIDEO"
@@ -176,7 +176,7 @@ Partial Public Class Form1
     ''' same four steps, and autoPlay=true in the query is what starts the stream without further
     ''' calls.
     ''' </summary>
-    Private Sub ToolStripMenuItem124_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem124_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem124.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "EVVANO TV : : SRB"
@@ -188,19 +188,19 @@ Partial Public Class Form1
     ''' copies. Show is modeless and returns at once, and nothing here stops either player, so
     ''' playback in this form carries on.
     ''' </summary>
-    Private Sub FacebookToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub FacebookToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles FacebookToolStripMenuItem.Click
         Form6.Show()
     End Sub
 
-    Private Sub YouTubeToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub YouTubeToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles YouTubeToolStripMenuItem.Click
         Form7.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem126_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem126_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem126.Click
         Form8.Show()
     End Sub
 
-    Private Sub TVWEB360ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub TVWEB360ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles TVWEB360ToolStripMenuItem.Click
         Form9.Show()
     End Sub
 
@@ -209,7 +209,7 @@ Partial Public Class Form1
     ''' content, and puts the program name in the title before opening Form10. Both players are left
     ''' idle, and whichever one was on top stays there.
     ''' </summary>
-    Private Sub ToolStripMenuItem127_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem127_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem127.Click
         wmp.Ctlcontrols.stop()
         Label2.Text = "EVVANO PLAYER V1.5"
         ' Chr(34) is a single double-quote character, not a movie URL. Assigning it replaces
@@ -224,21 +224,21 @@ Partial Public Class Form1
     ''' This is a live channel carried over RTMP. The stream address sits inside the SWF URL's
     ''' query, so switching the channel means editing this string, not the SWF.
     ''' </summary>
-    Private Sub ToolStripMenuItem125_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem125_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem125.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "RUSSIA TODAY : : EXTRA"
         Flash1.Movie = "http://rt.com/s/swf/player.swf?streamer=rtmp://fms5.visionip.tv/live&file=RT_3.flv&autostart=true&stretching=exactfit"
     End Sub
 
-    Private Sub ToolStripMenuItem128_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem128_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem128.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "RUSSIA TODAY AMERICA : : EXTRA"
         Flash1.Movie = "http://wwitv.com/tv_channels/player22.swf?streamer=rtmp://rt.fms.visionip.tv/live&file=RT_US_2&type=video&autostart=true&stretching=exactfit"
     End Sub
 
-    Private Sub ToolStripMenuItem67_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem67_Click_1(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem67.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "1 MUSIC CHANNEL : : EXTRA"
@@ -246,7 +246,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripMenuItem54_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem54_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem54.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "TSR INFO : : EXTRA"
@@ -254,7 +254,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripMenuItem129_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem129_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem129.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "ROMA UNO : : EXTRA"
@@ -262,7 +262,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripMenuItem130_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem130_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem130.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "SKY POKER : : EXTRA"
@@ -270,7 +270,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripMenuItem131_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem131_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem131.Click
         wmp.Ctlcontrols.stop()
         Flash1.BringToFront()
         Label2.Text = "JABUKA TV : : CRO"
@@ -684,4 +684,22 @@ Partial Public Class Form1
         Flash1.Movie = "http://www.youtube.com/v/KqAKePbriYU&feature=player_embedded&version=3"
 
     End Sub
+
+    ''' <summary>
+    ''' The films with no video of their own yet load YouTube's search player for their title, the
+    ''' menu text before " : : ". The title shows the whole menu text, year included.
+    ''' </summary>
+    Private Sub SEARCHEDFILM_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem146.Click, ToolStripMenuItem147.Click, ToolStripMenuItem148.Click,
+            ToolStripMenuItem160.Click, ToolStripMenuItem161.Click, ToolStripMenuItem162.Click,
+            ToolStripMenuItem163.Click, ToolStripMenuItem164.Click, ToolStripMenuItem165.Click,
+            ToolStripMenuItem166.Click, ToolStripMenuItem167.Click, ToolStripMenuItem168.Click,
+            ToolStripMenuItem169.Click, ToolStripMenuItem170.Click, ToolStripMenuItem171.Click,
+            ToolStripMenuItem172.Click, ToolStripMenuItem173.Click
+        Dim film As String = CType(sender, ToolStripMenuItem).Text
+        wmp.Ctlcontrols.stop()
+        Flash1.BringToFront()
+        Label2.Text = film
+        Flash1.Movie = "http://www.youtube.com/embed?listType=search&list=" & Uri.EscapeDataString(film.Substring(0, film.IndexOf(" : : ")))
+    End Sub
+
 End Class

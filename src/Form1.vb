@@ -163,14 +163,14 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Declared without WithEvents, so no Handles clause can attach to this WebClient's events.
-    ''' Handlers must be hooked with AddHandler and unhooked with RemoveHandler. The field is
-    ''' Nothing until something assigns it, and any member call before that throws
-    ''' NullReferenceException. The async completion events of WebClient come back on the thread
+    ''' Handlers must be hooked with AddHandler and unhooked with RemoveHandler. The WebClient is
+    ''' made with the form, and every web-page station downloads its page through this one
+    ''' instance. The async completion events of WebClient come back on the thread
     ''' that started the call only when that thread has a Windows Forms synchronization context. The
     ''' UI thread has one; a worker thread does not. Code reached from a worker must use Invoke
     ''' before touching any control declared here.
     ''' </summary>
-    Private WebPage As WebClient
+    Private WebPage As New WebClient
 
 #Region "Save And Load FAVORITES!!!"
 

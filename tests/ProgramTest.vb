@@ -1,23 +1,30 @@
+Imports System.Collections.ObjectModel
 Imports System.Reflection
 Imports Microsoft.VisualBasic.ApplicationServices
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Starts EVVANO PLAYER as My.Application does (OnCreateMainForm, then the main form shown) from
-''' empty saved favourites, and closes every window after the test.
+''' Starts EVVANO PLAYER as My.Application does (its command line, OnCreateMainForm, then the main
+''' form shown) from empty saved favourites, and closes every window after the test.
 ''' </summary>
 Public MustInherit Class ProgramTest
     Implements IDisposable
 
-    Protected ReadOnly Form As ZALSATRO.Form1
+    Protected Form As ZALSATRO.Form1
 
     Protected Sub New()
         Try
             DeleteSetting("SaveRestoreListBox")
         Catch ex As ArgumentException
         End Try
-        Dim app As New ZALSATRO.My.MyApplication()
+        Start()
+    End Sub
+
+    ''' <summary>Starts the program again, as a new run with this command line.</summary>
+    Protected Sub Start(ParamArray commandLine() As String)
+        Dim app As ZALSATRO.My.MyApplication = ZALSATRO.My.MyProject.Application
+        GetType(ConsoleApplicationBase).GetProperty("InternalCommandLine", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(app, New ReadOnlyCollection(Of String)(commandLine))
         GetType(WindowsFormsApplicationBase).GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(app, Nothing)
         Form = GetType(WindowsFormsApplicationBase).GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(app)
         Form.Show()
@@ -28,6 +35,11 @@ Public MustInherit Class ProgramTest
     Protected Shared Sub DoubleClick(control As Control)
         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
     End Sub
+
+    ''' <summary>The open window of this type, or Nothing.</summary>
+    Protected Shared Function OpenWindow(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T)().FirstOrDefault()
+    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each window In Application.OpenForms.Cast(Of Form)().ToList()

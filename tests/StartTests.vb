@@ -16,4 +16,10 @@ Public Class StartTests
         Assert.Matches("^\d\d:\d\d:\d\d", Form.ToolStripStatusLabel1.Text)
     End Sub
 
+    <Fact>
+    Public Sub LoadRegistersTheFavouritesFileType()
+        Assert.Equal("EVVANO PLAYER FAVORITES", My.Computer.Registry.ClassesRoot.OpenSubKey(".ypf").GetValue(""))
+        Assert.Equal(Application.ExecutablePath & " %1", My.Computer.Registry.ClassesRoot.OpenSubKey("EVVANO PLAYER FAVORITES\shell\open\command").GetValue(""))
+    End Sub
+
 End Class

@@ -32,7 +32,7 @@ Namespace AxShockwaveFlashObjects
 
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
-            TextRenderer.DrawText(e.Graphics, currentMovie, Font, ClientRectangle, ForeColor, TextFormatFlags.WordBreak)
+            TextRenderer.DrawText(e.Graphics, currentMovie, Font, ClientRectangle, ForeColor, TextFormatFlags.WordBreak Or TextFormatFlags.NoPrefix)
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

@@ -97,7 +97,7 @@ Namespace AxWMPLib
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
             Dim text As String = currentUrl & If(isFullScreen, vbCrLf & "(full screen)", "")
-            TextRenderer.DrawText(e.Graphics, text, Font, ClientRectangle, ForeColor, TextFormatFlags.WordBreak)
+            TextRenderer.DrawText(e.Graphics, text, Font, ClientRectangle, ForeColor, TextFormatFlags.WordBreak Or TextFormatFlags.NoPrefix)
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
