@@ -36,6 +36,17 @@ Public MustInherit Class ProgramTest
         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>
+    ''' Serves this file at this address (host/path) through the web server stand-in, as the proxy
+    ''' of every web request.
+    ''' </summary>
+    Protected Shared Sub ServeWeb(address As String, text As String)
+        Dim site = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(IO.Path.Combine(site, address)))
+        IO.File.WriteAllText(IO.Path.Combine(site, address), text)
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("127.0.0.1", WebServer.Listen(site, 0))
+    End Sub
+
     ''' <summary>The open window of this type, or Nothing.</summary>
     Protected Shared Function OpenWindow(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T)().FirstOrDefault()
