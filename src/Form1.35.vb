@@ -734,10 +734,9 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Moves the selected item one place up by inserting a copy above it and then removing the
-    ''' original. The removal relies on the selection following the original item, which the insert
-    ''' has pushed down by one. Example: with A, B, C and B selected (1), inserting at 0 gives B, A,
-    ''' B, C with the selection on index 2. Removing that gives B, A, C, and the selection is set to
-    ''' 0.
+    ''' original, which the insert has pushed down by one, so it is removed two places below the
+    ''' copy. Example: with A, B, C and B selected (1), inserting at 0 gives B, A, B, C. Removing
+    ''' index 2 gives B, A, C, and the selection is set to 0.
     ''' </summary>
     Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
         ' SelectedIndex > 0 rules out both no selection (-1) and the top item, which has nowhere
@@ -745,7 +744,7 @@ Partial Public Class Form1
         If (FAVORITES.SelectedItems.Count > 0) AndAlso (FAVORITES.SelectedIndex > 0) Then
             Dim insertion_index As Integer = FAVORITES.SelectedIndex - 1
             FAVORITES.Items.Insert(insertion_index, FAVORITES.SelectedItem)
-            FAVORITES.Items.RemoveAt(FAVORITES.SelectedIndex)
+            FAVORITES.Items.RemoveAt(insertion_index + 2)
             FAVORITES.SelectedIndex = insertion_index
         End If
     End Sub
@@ -776,7 +775,7 @@ Partial Public Class Form1
         If (FAVORITES.SelectedIndex > 0) Then
             Dim insertion_index As Integer = FAVORITES.SelectedIndex - 1
             FAVORITES.Items.Insert(insertion_index, FAVORITES.SelectedItem)
-            FAVORITES.Items.RemoveAt(FAVORITES.SelectedIndex)
+            FAVORITES.Items.RemoveAt(insertion_index + 2)
             FAVORITES.SelectedIndex = insertion_index
         End If
     End Sub

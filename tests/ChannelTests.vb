@@ -10,6 +10,14 @@ Public Class ChannelTests
     End Sub
 
     <Fact>
+    Public Sub ACountryWithNoListRaisesNone()
+        Form.ComboBox1.SelectedItem = "USA"
+        Form.ComboBox1.Items.Add("ATLANTIS")
+        Form.ComboBox1.SelectedItem = "ATLANTIS"
+        Assert.Equal(0, Form.Controls.GetChildIndex(Form.ListBoxUSA))
+    End Sub
+
+    <Fact>
     Public Sub DoubleClickingAChannelPlaysItWithItsCaption()
         Form.ListBoxUSA.SelectedItem = "ALMAVISION"
         DoubleClick(Form.ListBoxUSA)

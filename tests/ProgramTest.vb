@@ -47,6 +47,22 @@ Public MustInherit Class ProgramTest
         Net.WebRequest.DefaultWebProxy = New Net.WebProxy("127.0.0.1", WebServer.Listen(site, 0))
     End Sub
 
+    ''' <summary>
+    ''' Answers the next file dialog, once it is open, with this path and its Open or Save button.
+    ''' </summary>
+    Protected Shared Sub AnswerFileDialog(path As String)
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "DialogForm")
+                If dialog Is Nothing Then Return
+                timer.Stop()
+                dialog.Controls.OfType(Of ComboBox)().Last(Function(box) box.GetType() Is GetType(ComboBox)).Text = path
+                dialog.Controls.OfType(Of Button)().First(Function(button) button.Text = "Open" OrElse button.Text = "Save").PerformClick()
+            End Sub
+        timer.Start()
+    End Sub
+
     ''' <summary>The open window of this type, or Nothing.</summary>
     Protected Shared Function OpenWindow(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T)().FirstOrDefault()

@@ -1,0 +1,34 @@
+Public Class PanelTests
+    Inherits ProgramTest
+
+    <Fact>
+    Public Sub TheSidePanelOpensClosesAndShowsHelpChatAndFavourites()
+        Form.Button3.PerformClick()
+        Assert.Equal(900, Form.Width)
+        Assert.Equal("<", Form.Button3.Text)
+        Form.Button2.PerformClick()
+        Assert.Equal(0, Form.Controls.GetChildIndex(Form.RichTextBox2))
+        Assert.Contains("LAUNCH", Form.RichTextBox2.Text)
+        Form.ComboBox1.SelectedItem = "USA"
+        Form.Button8.PerformClick()
+        Assert.Equal(0, Form.Controls.GetChildIndex(Form.WebBrowser1))
+        Assert.Equal("SELECT COUNTRY", Form.ComboBox1.Text)
+        Form.Button10.PerformClick()
+        Assert.True(Form.Controls.GetChildIndex(Form.FAVORITES) < Form.Controls.GetChildIndex(Form.WebBrowser1))
+        Form.Button3.PerformClick()
+        Assert.Equal(650, Form.Width)
+        Assert.Equal(">", Form.Button3.Text)
+    End Sub
+
+    <Fact>
+    Public Sub AtAnyOtherWidthTheToggleAndHelpDoNothing()
+        Form.Width = 700
+        Dim help = Form.Controls.GetChildIndex(Form.RichTextBox2)
+        Form.Button3.PerformClick()
+        Form.Button2.PerformClick()
+        Assert.Equal(700, Form.Width)
+        Assert.Equal(">", Form.Button3.Text)
+        Assert.Equal(help, Form.Controls.GetChildIndex(Form.RichTextBox2))
+    End Sub
+
+End Class
