@@ -302,8 +302,6 @@ Partial Public Class Form1
             Label2.Text = "GELISIM TV : : TURKEY"
         End If
 
-        ' The list text tested here ends in "TV TV", while the caption below drops the repeated
-        ' "TV". The test string must keep the list item's exact text whatever the caption says.
         If ListBoxTURKEY.SelectedItem = "GTV GUNEY DOGU TV" Then
             Flash1.Movie = """"
             wmp.BringToFront()
