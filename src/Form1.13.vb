@@ -337,7 +337,7 @@ Partial Public Class Form1
         ' later.
         OpenFileDialog1.RestoreDirectory = True
 
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
 
         ' The same clear-and-raise steps as a channel, so a local file appears in the same player
         ' area with the controls still on top.

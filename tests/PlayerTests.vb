@@ -47,7 +47,7 @@ Public Class PlayerTests
     End Sub
 
     <Fact>
-    Public Sub OpenFilePlaysTheChosenFile()
+    Public Sub OpenFilePlaysTheChosenFileAndCancelLeavesThePlayerAsItWas()
         Dim clip = IO.Path.Combine(IO.Path.GetTempPath(), "clip.mp3")
         IO.File.WriteAllText(clip, "")
         AnswerFileDialog(clip)
@@ -55,6 +55,10 @@ Public Class PlayerTests
         Assert.Equal(clip, Form.wmp.URL)
         Assert.Equal(clip, Form.TextBox1.Text)
         Assert.Equal("EVVANO PLAYER V1.5", Form.Label2.Text)
+        Form.wmp.URL = "http://streams.example/live.asx"
+        AnswerWindow("DialogForm", Sub(dialog) dialog.CancelButton.PerformClick())
+        Form.Button5.PerformClick()
+        Assert.Equal("http://streams.example/live.asx", Form.wmp.URL)
     End Sub
 
 End Class
