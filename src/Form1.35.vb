@@ -505,16 +505,23 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Fetches the published version text and compares it with this build's version. A failed
-    ''' request throws from GetResponse, and nothing in this handler catches it.
+    ''' request shows its error message and ends the check.
     ''' </summary>
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
         Dim newversion As String
         Dim currentversion As String
 
         Dim request As System.Net.WebRequest = System.Net.WebRequest.Create("http://sites.google.com/site/evvano/currentversion.txt?attredirects=0&d=1")
-        Dim response As System.Net.WebResponse = request.GetResponse()
-        Dim reader As System.IO.StreamReader = New System.IO.StreamReader(response.GetResponseStream())
-        newversion = reader.ReadToEnd()
+        Try
+            Using response As System.Net.WebResponse = request.GetResponse()
+                Using reader As System.IO.StreamReader = New System.IO.StreamReader(response.GetResponseStream())
+                    newversion = reader.ReadToEnd()
+                End Using
+            End Using
+        Catch ex As System.Net.WebException
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+            Exit Sub
+        End Try
 
 
         currentversion = Application.ProductVersion
@@ -577,7 +584,7 @@ Partial Public Class Form1
         ' runs this executable with the file path in place of %1, and the file shows the
         ' executable's icon.
         My.Computer.Registry.ClassesRoot.CreateSubKey(".ypf").SetValue("", "EVVANO PLAYER FAVORITES")
-        My.Computer.Registry.ClassesRoot.CreateSubKey("EVVANO PLAYER FAVORITES\shell\open\command").SetValue("", Application.ExecutablePath & " %1")
+        My.Computer.Registry.ClassesRoot.CreateSubKey("EVVANO PLAYER FAVORITES\shell\open\command").SetValue("", Chr(34) & Application.ExecutablePath & Chr(34) & " " & Chr(34) & "%1" & Chr(34))
         My.Computer.Registry.ClassesRoot.CreateSubKey("EVVANO PLAYER FAVORITES\DefaultIcon").SetValue("", Application.ExecutablePath)
 
         ' Clear the list.
@@ -596,9 +603,8 @@ Partial Public Class Form1
             Count += 1
         Loop
 
-        ' Opening a .ypf file runs the registered command with its path in place of %1, which is
-        ' unquoted, so a path with spaces arrives split. Its lines replace the list, as
-        ' Favorites > Load does.
+        ' Opening a .ypf file runs the registered command with its path in place of %1. Its lines
+        ' replace the list, as Favorites > Load does.
         Dim ypf As String = String.Join(" ", My.Application.CommandLineArgs)
         If ypf.EndsWith(".ypf", StringComparison.OrdinalIgnoreCase) Then
             FAVORITES.Items.Clear()

@@ -51,14 +51,22 @@ Public MustInherit Class ProgramTest
     ''' Answers the next file dialog, once it is open, with this path and its Open or Save button.
     ''' </summary>
     Protected Shared Sub AnswerFileDialog(path As String)
+        AnswerWindow("DialogForm",
+            Sub(dialog)
+                dialog.Controls.OfType(Of ComboBox)().Last(Function(box) box.GetType() Is GetType(ComboBox)).Text = path
+                dialog.Controls.OfType(Of Button)().First(Function(button) button.Text = "Open" OrElse button.Text = "Save").PerformClick()
+            End Sub)
+    End Sub
+
+    ''' <summary>Answers the next window of this type (a file dialog, a message box) once it is open.</summary>
+    Protected Shared Sub AnswerWindow(typeName As String, answer As Action(Of Form))
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick,
             Sub()
-                Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "DialogForm")
-                If dialog Is Nothing Then Return
+                Dim window = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = typeName)
+                If window Is Nothing Then Return
                 timer.Stop()
-                dialog.Controls.OfType(Of ComboBox)().Last(Function(box) box.GetType() Is GetType(ComboBox)).Text = path
-                dialog.Controls.OfType(Of Button)().First(Function(button) button.Text = "Open" OrElse button.Text = "Save").PerformClick()
+                answer(window)
             End Sub
         timer.Start()
     End Sub

@@ -19,7 +19,7 @@ Public Class StartTests
     <Fact>
     Public Sub LoadRegistersTheFavouritesFileType()
         Assert.Equal("EVVANO PLAYER FAVORITES", My.Computer.Registry.ClassesRoot.OpenSubKey(".ypf").GetValue(""))
-        Assert.Equal(Application.ExecutablePath & " %1", My.Computer.Registry.ClassesRoot.OpenSubKey("EVVANO PLAYER FAVORITES\shell\open\command").GetValue(""))
+        Assert.Equal($"""{Application.ExecutablePath}"" ""%1""", My.Computer.Registry.ClassesRoot.OpenSubKey("EVVANO PLAYER FAVORITES\shell\open\command").GetValue(""))
     End Sub
 
 End Class

@@ -18,6 +18,22 @@ Public Class WebTests
     End Sub
 
     <Fact>
+    Public Sub AnUpdateCheckTheServerRefusesShowsItsErrorAndNoNotice()
+        ServeWeb("nothing.example/here.txt", "")
+        Dim shown = 0
+        Dim closeMessage As Action(Of Form) =
+            Sub(box)
+                shown += 1
+                box.Close()
+            End Sub
+        AnswerWindow("MessageBoxForm", closeMessage)
+        Form.Button7.PerformClick()
+        Assert.Equal(1, shown)
+        Assert.Null(OpenWindow(Of ZALSATRO.Dialog2)())
+        Assert.Null(OpenWindow(Of ZALSATRO.Dialog3)())
+    End Sub
+
+    <Fact>
     Public Sub AWebPageStationIsSavedAsInternetZoneAndOpenedInThePageWindow()
         ServeWeb("channel-pages.example/rs/jtv/B92_INFO_SRB.html", "<!DOCTYPE html>" & vbLf & "<html>B92</html>")
         IO.Directory.CreateDirectory("C:")
