@@ -466,9 +466,9 @@ Partial Public Class Form1
         ' name ending in those letters. A repeated pattern like *.avi has no effect.
         OpenFileDialog1.Filter = "Media Files|*.asf;*.asx;*.avi;*.wav;*.wax;*.wma;*.wm;*.avi;*m3u;*mp2v;*.mpg;*.mpeg;*.m1v;*.mp2;*.mp3;*.m3u;*.mpa;*.mpe;*mpv2;*.vob;*.mid;*midi;*.rmi;*.aif;*.aifc;*.aiff;*.au;*.snd;*.ivf;*.mov;*.qt;*.swf;*.flv"
         OpenFileDialog1.RestoreDirectory = True
-        ' The dialog result is not checked, so the steps below also run when the user cancels. In
-        ' that case wmp.URL and TextBox1 get whatever FileName already held.
-        OpenFileDialog1.ShowDialog()
+        ' If the user cancels, the steps below are skipped and the current stream and file stay as
+        ' they are.
+        If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
 
         ' Replacing the stream URL with a single quote character means the documentary is no
         ' longer the movie loaded in Flash1 before wmp takes the front.

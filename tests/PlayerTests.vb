@@ -58,6 +58,8 @@ Public Class PlayerTests
         Form.wmp.URL = "http://streams.example/live.asx"
         AnswerWindow("DialogForm", Sub(dialog) dialog.CancelButton.PerformClick())
         Form.Button5.PerformClick()
+        AnswerWindow("DialogForm", Sub(dialog) dialog.CancelButton.PerformClick())
+        Form.OPENFILEToolStripMenuItem.PerformClick()
         Assert.Equal("http://streams.example/live.asx", Form.wmp.URL)
     End Sub
 
