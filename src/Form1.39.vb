@@ -570,9 +570,17 @@ Partial Public Class Form1
     Private Sub CheckForUpdatesToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CheckForUpdatesToolStripMenuItem.Click
 
         Dim dohvatiTxt = WebRequest.Create("http://updates.example/currentversion.txt?attredirects=0&d=1")
-        Dim dohvatiOdgovor As WebResponse = dohvatiTxt.GetResponse
-        Dim citajStream As StreamReader = New StreamReader(dohvatiOdgovor.GetResponseStream())
-        Dim dohvatiCijelateksttxt As String = citajStream.ReadToEnd()
+        Dim dohvatiCijelateksttxt As String
+        Try
+            Using dohvatiOdgovor As WebResponse = dohvatiTxt.GetResponse
+                Using citajStream As StreamReader = New StreamReader(dohvatiOdgovor.GetResponseStream())
+                    dohvatiCijelateksttxt = citajStream.ReadToEnd()
+                End Using
+            End Using
+        Catch ex As WebException
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
         Dim trenutnaVerzija As String = Application.ProductVersion
 
         If (dohvatiCijelateksttxt.Contains(trenutnaVerzija)) Then
@@ -598,9 +606,8 @@ Partial Public Class Form1
         ' afternoon shows as 14:05:09 PM. In cultures with an empty designator, the text ends in a
         ' trailing space.
         ToolStripStatusLabel1.Text = Now.ToString("HH:mm:ss tt")
-        ' The date uses day.month.four-digit-year with dots. The tt specifier appends the AM/PM
-        ' designator here too.
-        ToolStripStatusLabel2.Text = Now.ToString("dd.MM.yyyy tt")
+        ' The date uses day.month.four-digit-year with dots.
+        ToolStripStatusLabel2.Text = Now.ToString("dd.MM.yyyy")
     End Sub
 
     ''' <summary>

@@ -9,10 +9,10 @@ Public Class StartTests
         Assert.Contains("BARCELONA TV", Form.ListBoxSPAIN.Items.Cast(Of String)())
         Assert.Equal(650, Form.Width)
         Dim until = Now.AddSeconds(3)
-        Do While Form.ToolStripStatusLabel2.Text <> Now.ToString("dd.MM.yyyy tt") AndAlso Now < until
+        Do While Form.ToolStripStatusLabel2.Text <> Now.ToString("dd.MM.yyyy") AndAlso Now < until
             Application.DoEvents()
         Loop
-        Assert.Equal(Now.ToString("dd.MM.yyyy tt"), Form.ToolStripStatusLabel2.Text)
+        Assert.Equal(Now.ToString("dd.MM.yyyy"), Form.ToolStripStatusLabel2.Text)
         Assert.Matches("^\d\d:\d\d:\d\d", Form.ToolStripStatusLabel1.Text)
     End Sub
 

@@ -28,7 +28,9 @@ Public Class WebTests
             End Sub
         AnswerWindow("MessageBoxForm", closeMessage)
         Form.Button7.PerformClick()
-        Assert.Equal(1, shown)
+        AnswerWindow("MessageBoxForm", closeMessage)
+        Form.CheckForUpdatesToolStripMenuItem.PerformClick()
+        Assert.Equal(2, shown)
         Assert.Null(OpenWindow(Of ZALSATRO.Dialog2)())
         Assert.Null(OpenWindow(Of ZALSATRO.Dialog3)())
     End Sub
