@@ -144,16 +144,15 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button3.Click
 
-        ' Only the exact widths 650 and 900 are recognised. If the form has any other width, for
-        ' example after the user drags its border or after the system rescales it, neither branch
-        ' runs. The click then changes nothing, and the arrow text also stays as it was.
-        If Me.Width = 650 Then
+        ' Any width below 900 counts as narrow and any other width as wide, so a form that the
+        ' system has rescaled still toggles, to 900 or 650.
+        If Me.Width < 900 Then
             ' Widening adds 900 - 650 = 250 pixels. The extra panel must fit inside that strip to
             ' be fully shown.
             Me.Width = 900
             ' "<" tells the user that the next click will narrow the form.
             Button3.Text = "<"
-        ElseIf Me.Width = 900 Then
+        Else
             ' Narrowing goes back to exactly 650, so the next click matches the first branch again
             ' and widens the form.
             Me.Width = 650

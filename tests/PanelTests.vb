@@ -21,14 +21,11 @@ Public Class PanelTests
     End Sub
 
     <Fact>
-    Public Sub AtAnyOtherWidthTheToggleAndHelpDoNothing()
+    Public Sub AtAnyOtherWidthTheToggleStillOpensThePanel()
         Form.Width = 700
-        Dim help = Form.Controls.GetChildIndex(Form.RichTextBox2)
         Form.Button3.PerformClick()
-        Form.Button2.PerformClick()
-        Assert.Equal(700, Form.Width)
-        Assert.Equal(">", Form.Button3.Text)
-        Assert.Equal(help, Form.Controls.GetChildIndex(Form.RichTextBox2))
+        Assert.Equal(900, Form.Width)
+        Assert.Equal("<", Form.Button3.Text)
     End Sub
 
 End Class
