@@ -541,11 +541,10 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Only the exact widths 650 and 900 act. Any other width, such as one left by the user
-    ''' resizing the window, does nothing.
+    ''' Any width below 900 counts as closed: the form widens to 900 and the panel opens.
     ''' </summary>
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
-        If Me.Width = 650 Then
+        If Me.Width < 900 Then
             Me.Width = 900
             FAVORITES.BringToFront()
             Button9.BringToFront()

@@ -493,10 +493,9 @@ Partial Public Class Form1
 
     Private Sub CHATToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CHATToolStripMenuItem.Click
 
-        ' The form uses two widths: 650 with the side panel closed and 900 with it open. At any
-        ' other width, for example after a manual resize, neither branch runs and the click does
-        ' nothing.
-        If Me.Width = 650 Then
+        ' The form uses two widths: 650 with the side panel closed and 900 with it open. Any width
+        ' below 900 counts as closed.
+        If Me.Width < 900 Then
             Me.Width = 900
             ' Button3's text only changes when the panel opens here. At 900 it is left as it is.
             Button3.Text = "<"
@@ -522,7 +521,7 @@ Partial Public Class Form1
 
     Private Sub FAVORITESToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles FAVORITESToolStripMenuItem1.Click
 
-        If Me.Width = 650 Then
+        If Me.Width < 900 Then
             Me.Width = 900
             Button3.Text = "<"
             ' FAVORITES is raised first and its buttons after it. In the reverse order the panel
@@ -554,10 +553,10 @@ Partial Public Class Form1
 
     Private Sub EVVANOHELPToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EVVANOHELPToolStripMenuItem.Click
 
-        ' These are two separate Ifs, not ElseIf. Starting from 650, the first block widens the
+        ' These are two separate Ifs, not ElseIf. Starting below 900, the first block widens the
         ' form to 900, so the second block runs too and repeats the same two steps. The end result
         ' is the same as with a single branch.
-        If Me.Width = 650 Then
+        If Me.Width < 900 Then
             Me.Width = 900
             RichTextBox2.BringToFront()
             Button3.Text = "<"

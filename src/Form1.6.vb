@@ -36,18 +36,17 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' The panel opens only when the width is exactly 650. Any other width, such as after a manual
-    ''' resize, skips this block, and the second block applies only at exactly 900. At any other
-    ''' width the click does nothing.
+    ''' Any width below 900 counts as closed: the form widens to 900 and the panel opens. The
+    ''' second block applies at 900.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        If Me.Width = 650 Then
+        If Me.Width < 900 Then
             Me.Width = 900
             RichTextBox2.BringToFront()
             Button3.Text = "<"
             ComboBox1.Text = "SELECT COUNTRY"
         End If
-        ' On the click that widens the form from 650, this check also matches, because the width
+        ' On the click that widens the form, this check also matches, because the width
         ' is now 900. Its two steps then run a second time with no further effect.
         If Me.Width = 900 Then
             RichTextBox2.BringToFront()
@@ -60,7 +59,7 @@ Partial Public Class Form1
     ''' same, or the menu and the button will leave the form in different states.
     ''' </summary>
     Private Sub HELPToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HELPToolStripMenuItem.Click
-        If Me.Width = 650 Then
+        If Me.Width < 900 Then
             Me.Width = 900
             RichTextBox2.BringToFront()
             Button3.Text = "<"

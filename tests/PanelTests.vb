@@ -21,11 +21,15 @@ Public Class PanelTests
     End Sub
 
     <Fact>
-    Public Sub AtAnyOtherWidthTheToggleStillOpensThePanel()
+    Public Sub AtAnyOtherWidthTheToggleAndHelpStillOpenThePanel()
         Form.Width = 700
         Form.Button3.PerformClick()
         Assert.Equal(900, Form.Width)
         Assert.Equal("<", Form.Button3.Text)
+        Form.Width = 700
+        Form.Button2.PerformClick()
+        Assert.Equal(900, Form.Width)
+        Assert.Equal(0, Form.Controls.GetChildIndex(Form.RichTextBox2))
     End Sub
 
 End Class
