@@ -729,7 +729,7 @@ Partial Public Class Form1
             Label2.BringToFront()
             TextBox1.BringToFront()
             Button6.BringToFront()
-            wmp.URL = "https://channels.example/extra/ita/RAISPORTITA.asx?attredirects=0&d=1"
+            wmp.URL = "http://channels.example/extra/ita/RAISPORTITA.asx?attredirects=0&d=1"
             Label2.Text = "RAI SPORT : : ITALY"
         End If
     End Sub
