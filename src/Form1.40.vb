@@ -127,9 +127,9 @@ Partial Public Class Form1
 
         Form4.Show()
         Form4.Text = ("B92 INFO : : SRB")
-        Dim u = MarkAsInternetZone(WebPage.DownloadString("http://channel-pages.example/rs/jtv/B92_INFO_SRB.html?attredirects=0&d=1"))
-        My.Computer.FileSystem.WriteAllText("C:\temp.html", u, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim u = MarkAsInternetZone(DownloadPage("http://channel-pages.example/rs/jtv/B92_INFO_SRB.html?attredirects=0&d=1"))
+        My.Computer.FileSystem.WriteAllText(TempPage, u, False)
+        Form4.WebBrowser1.Navigate(TempPage)
     End Sub
 
     Private Sub ToolStripMenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem6.Click
@@ -141,9 +141,9 @@ Partial Public Class Form1
 
         Form4.Show()
         Form4.Text = ("KANAL 3 : : BIH")
-        Dim u = MarkAsInternetZone(WebPage.DownloadString("http://channel-pages.example/ba/jtv/KANAL_3_BIH.html?attredirects=0&d=1"))
-        My.Computer.FileSystem.WriteAllText("C:\temp.html", u, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim u = MarkAsInternetZone(DownloadPage("http://channel-pages.example/ba/jtv/KANAL_3_BIH.html?attredirects=0&d=1"))
+        My.Computer.FileSystem.WriteAllText(TempPage, u, False)
+        Form4.WebBrowser1.Navigate(TempPage)
     End Sub
 
     Private Sub ToolStripMenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem7.Click
@@ -155,9 +155,9 @@ Partial Public Class Form1
 
         Form4.Show()
         Form4.Text = ("RTV TK : : BIH")
-        Dim u = MarkAsInternetZone(WebPage.DownloadString("http://channel-pages.example/ba/jtv/RTV_TK_BIH.html?attredirects=0&d=1"))
-        My.Computer.FileSystem.WriteAllText("C:\temp.html", u, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim u = MarkAsInternetZone(DownloadPage("http://channel-pages.example/ba/jtv/RTV_TK_BIH.html?attredirects=0&d=1"))
+        My.Computer.FileSystem.WriteAllText(TempPage, u, False)
+        Form4.WebBrowser1.Navigate(TempPage)
     End Sub
 
     Private Sub ToolStripMenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem8.Click
@@ -169,9 +169,9 @@ Partial Public Class Form1
 
         Form4.Show()
         Form4.Text = ("TV SLOBOMIR : : BIH")
-        Dim u = MarkAsInternetZone(WebPage.DownloadString("http://channel-pages.example/ba/jtv/TV_SLOBOMIR_BIH.html?attredirects=0&d=1"))
-        My.Computer.FileSystem.WriteAllText("C:\temp.html", u, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim u = MarkAsInternetZone(DownloadPage("http://channel-pages.example/ba/jtv/TV_SLOBOMIR_BIH.html?attredirects=0&d=1"))
+        My.Computer.FileSystem.WriteAllText(TempPage, u, False)
+        Form4.WebBrowser1.Navigate(TempPage)
     End Sub
 
     Private Sub ToolStripMenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem9.Click
@@ -184,9 +184,9 @@ Partial Public Class Form1
 
         Form4.Show()
         Form4.Text = ("RTV SLON : : BIH")
-        Dim u = MarkAsInternetZone(WebPage.DownloadString("http://channel-pages.example/ba/jtv/TV_SLON_BIH.html?attredirects=0&d=1"))
-        My.Computer.FileSystem.WriteAllText("C:\temp.html", u, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim u = MarkAsInternetZone(DownloadPage("http://channel-pages.example/ba/jtv/TV_SLON_BIH.html?attredirects=0&d=1"))
+        My.Computer.FileSystem.WriteAllText(TempPage, u, False)
+        Form4.WebBrowser1.Navigate(TempPage)
     End Sub
 
     Private Sub ToolStripMenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem10.Click
@@ -199,9 +199,9 @@ Partial Public Class Form1
 
         Form4.Show()
         Form4.Text = ("NTV MONTENA : : MNE")
-        Dim u = MarkAsInternetZone(WebPage.DownloadString("http://channel-pages.example/me/jtv/NTV_MONTENA_MNE.html?attredirects=0&d=1"))
-        My.Computer.FileSystem.WriteAllText("C:\temp.html", u, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim u = MarkAsInternetZone(DownloadPage("http://channel-pages.example/me/jtv/NTV_MONTENA_MNE.html?attredirects=0&d=1"))
+        My.Computer.FileSystem.WriteAllText(TempPage, u, False)
+        Form4.WebBrowser1.Navigate(TempPage)
     End Sub
 
     Private Sub ToolStripMenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem11.Click
@@ -213,9 +213,9 @@ Partial Public Class Form1
 
         Form4.Show()
         Form4.Text = ("F KANAL : : SRB")
-        Dim u = MarkAsInternetZone(WebPage.DownloadString("http://channel-pages.example/rs/jtv/F_KANAL_SRB.html?attredirects=0&d=1"))
-        My.Computer.FileSystem.WriteAllText("C:\temp.html", u, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim u = MarkAsInternetZone(DownloadPage("http://channel-pages.example/rs/jtv/F_KANAL_SRB.html?attredirects=0&d=1"))
+        My.Computer.FileSystem.WriteAllText(TempPage, u, False)
+        Form4.WebBrowser1.Navigate(TempPage)
     End Sub
 
     Private Sub ToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem12.Click
@@ -227,9 +227,9 @@ Partial Public Class Form1
 
         Form4.Show()
         Form4.Text = ("KANAL 022 : : SRB")
-        Dim u = MarkAsInternetZone(WebPage.DownloadString("http://channel-pages.example/rs/jtv/KANAL_022_SRB.html?attredirects=0&d=1"))
-        My.Computer.FileSystem.WriteAllText("C:\temp.html", u, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim u = MarkAsInternetZone(DownloadPage("http://channel-pages.example/rs/jtv/KANAL_022_SRB.html?attredirects=0&d=1"))
+        My.Computer.FileSystem.WriteAllText(TempPage, u, False)
+        Form4.WebBrowser1.Navigate(TempPage)
     End Sub
 
     Private Sub ToolStripMenuItem13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem13.Click
@@ -242,9 +242,9 @@ Partial Public Class Form1
 
         Form4.Show()
         Form4.Text = ("KTV ZRENJANIN : : SRB")
-        Dim u = MarkAsInternetZone(WebPage.DownloadString("http://channel-pages.example/rs/jtv/KTV_ZRENJANIN_SRB.html?attredirects=0&d=1"))
-        My.Computer.FileSystem.WriteAllText("C:\temp.html", u, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim u = MarkAsInternetZone(DownloadPage("http://channel-pages.example/rs/jtv/KTV_ZRENJANIN_SRB.html?attredirects=0&d=1"))
+        My.Computer.FileSystem.WriteAllText(TempPage, u, False)
+        Form4.WebBrowser1.Navigate(TempPage)
     End Sub
 
     Private Sub ToolStripMenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem14.Click
@@ -257,9 +257,9 @@ Partial Public Class Form1
 
         Form4.Show()
         Form4.Text = ("RTV NP : : SRB")
-        Dim u = MarkAsInternetZone(WebPage.DownloadString("http://channel-pages.example/rs/jtv/RTVNP_SRB.html?attredirects=0&d=1"))
-        My.Computer.FileSystem.WriteAllText("C:\temp.html", u, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim u = MarkAsInternetZone(DownloadPage("http://channel-pages.example/rs/jtv/RTVNP_SRB.html?attredirects=0&d=1"))
+        My.Computer.FileSystem.WriteAllText(TempPage, u, False)
+        Form4.WebBrowser1.Navigate(TempPage)
     End Sub
 
     Private Sub ToolStripMenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem15.Click
@@ -272,9 +272,9 @@ Partial Public Class Form1
 
         Form4.Show()
         Form4.Text = ("RTV OK : : SRB")
-        Dim u = MarkAsInternetZone(WebPage.DownloadString("http://channel-pages.example/rs/jtv/RTV_OK_SRB.html?attredirects=0&d=1"))
-        My.Computer.FileSystem.WriteAllText("C:\temp.html", u, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim u = MarkAsInternetZone(DownloadPage("http://channel-pages.example/rs/jtv/RTV_OK_SRB.html?attredirects=0&d=1"))
+        My.Computer.FileSystem.WriteAllText(TempPage, u, False)
+        Form4.WebBrowser1.Navigate(TempPage)
     End Sub
 
     Private Sub ToolStripMenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem16.Click
@@ -286,9 +286,9 @@ Partial Public Class Form1
 
         Form4.Show()
         Form4.Text = ("RTV SUNCE : : SRB")
-        Dim u = MarkAsInternetZone(WebPage.DownloadString("http://channel-pages.example/rs/jtv/RTV_SUNCE_ARANDJELOVAC_SRB.html?attredirects=0&d=1"))
-        My.Computer.FileSystem.WriteAllText("C:\temp.html", u, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim u = MarkAsInternetZone(DownloadPage("http://channel-pages.example/rs/jtv/RTV_SUNCE_ARANDJELOVAC_SRB.html?attredirects=0&d=1"))
+        My.Computer.FileSystem.WriteAllText(TempPage, u, False)
+        Form4.WebBrowser1.Navigate(TempPage)
     End Sub
 
     Private Sub ToolStripMenuItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem17.Click
@@ -301,9 +301,9 @@ Partial Public Class Form1
 
         Form4.Show()
         Form4.Text = ("TIMOCKA TV : : SRB")
-        Dim u = MarkAsInternetZone(WebPage.DownloadString("http://channel-pages.example/rs/jtv/TIMOCKA_TV_SRB.html?attredirects=0&d=1"))
-        My.Computer.FileSystem.WriteAllText("C:\temp.html", u, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim u = MarkAsInternetZone(DownloadPage("http://channel-pages.example/rs/jtv/TIMOCKA_TV_SRB.html?attredirects=0&d=1"))
+        My.Computer.FileSystem.WriteAllText(TempPage, u, False)
+        Form4.WebBrowser1.Navigate(TempPage)
     End Sub
 
     Private Sub ToolStripMenuItem18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem18.Click
@@ -315,9 +315,9 @@ Partial Public Class Form1
 
         Form4.Show()
         Form4.Text = ("TV APOLO : : SRB")
-        Dim u = MarkAsInternetZone(WebPage.DownloadString("http://channel-pages.example/rs/jtv/TV_APOLO_SRB.html?attredirects=0&d=1"))
-        My.Computer.FileSystem.WriteAllText("C:\temp.html", u, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim u = MarkAsInternetZone(DownloadPage("http://channel-pages.example/rs/jtv/TV_APOLO_SRB.html?attredirects=0&d=1"))
+        My.Computer.FileSystem.WriteAllText(TempPage, u, False)
+        Form4.WebBrowser1.Navigate(TempPage)
     End Sub
 
     Private Sub ToolStripMenuItem19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem19.Click
@@ -329,9 +329,9 @@ Partial Public Class Form1
 
         Form4.Show()
         Form4.Text = ("TV AS : : SRB")
-        Dim u = MarkAsInternetZone(WebPage.DownloadString("http://channel-pages.example/rs/jtv/TV_AS_SRB.html?attredirects=0&d=1"))
-        My.Computer.FileSystem.WriteAllText("C:\temp.html", u, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim u = MarkAsInternetZone(DownloadPage("http://channel-pages.example/rs/jtv/TV_AS_SRB.html?attredirects=0&d=1"))
+        My.Computer.FileSystem.WriteAllText(TempPage, u, False)
+        Form4.WebBrowser1.Navigate(TempPage)
     End Sub
 
     Private Sub ToolStripMenuItem20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem20.Click
@@ -343,9 +343,9 @@ Partial Public Class Form1
 
         Form4.Show()
         Form4.Text = ("TV FOLK DISK : : SRB")
-        Dim u = MarkAsInternetZone(WebPage.DownloadString("http://channel-pages.example/rs/jtv/TV_FOLK_DISK_SRB.html?attredirects=0&d=1"))
-        My.Computer.FileSystem.WriteAllText("C:\temp.html", u, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim u = MarkAsInternetZone(DownloadPage("http://channel-pages.example/rs/jtv/TV_FOLK_DISK_SRB.html?attredirects=0&d=1"))
+        My.Computer.FileSystem.WriteAllText(TempPage, u, False)
+        Form4.WebBrowser1.Navigate(TempPage)
     End Sub
 
     Private Sub ToolStripMenuItem21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem21.Click
@@ -357,9 +357,9 @@ Partial Public Class Form1
 
         Form4.Show()
         Form4.Text = ("TV KLADOVO : : SRB")
-        Dim u = MarkAsInternetZone(WebPage.DownloadString("http://channel-pages.example/rs/jtv/TV_KLADOVO_SRB.html?attredirects=0&d=1"))
-        My.Computer.FileSystem.WriteAllText("C:\temp.html", u, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim u = MarkAsInternetZone(DownloadPage("http://channel-pages.example/rs/jtv/TV_KLADOVO_SRB.html?attredirects=0&d=1"))
+        My.Computer.FileSystem.WriteAllText(TempPage, u, False)
+        Form4.WebBrowser1.Navigate(TempPage)
     End Sub
 
     Private Sub ToolStripMenuItem22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem22.Click
@@ -371,9 +371,9 @@ Partial Public Class Form1
 
         Form4.Show()
         Form4.Text = ("TV PROTOKOL K-1 : : SRB")
-        Dim u = MarkAsInternetZone(WebPage.DownloadString("http://channel-pages.example/rs/jtv/TV_PROTOKOL_K-1_SRB.html?attredirects=0&d=1"))
-        My.Computer.FileSystem.WriteAllText("C:\temp.html", u, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim u = MarkAsInternetZone(DownloadPage("http://channel-pages.example/rs/jtv/TV_PROTOKOL_K-1_SRB.html?attredirects=0&d=1"))
+        My.Computer.FileSystem.WriteAllText(TempPage, u, False)
+        Form4.WebBrowser1.Navigate(TempPage)
     End Sub
 
     Private Sub ToolStripMenuItem23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem23.Click
@@ -385,9 +385,9 @@ Partial Public Class Form1
 
         Form4.Show()
         Form4.Text = ("TV RAMA : : SRB")
-        Dim u = MarkAsInternetZone(WebPage.DownloadString("http://channel-pages.example/rs/jtv/TV_RAMA_SRB.html?attredirects=0&d=1"))
-        My.Computer.FileSystem.WriteAllText("C:\temp.html", u, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim u = MarkAsInternetZone(DownloadPage("http://channel-pages.example/rs/jtv/TV_RAMA_SRB.html?attredirects=0&d=1"))
+        My.Computer.FileSystem.WriteAllText(TempPage, u, False)
+        Form4.WebBrowser1.Navigate(TempPage)
     End Sub
 
     Private Sub ToolStripMenuItem24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem24.Click
@@ -399,9 +399,9 @@ Partial Public Class Form1
 
         Form4.Show()
         Form4.Text = ("TV SEZAM : : SRB")
-        Dim u = MarkAsInternetZone(WebPage.DownloadString("http://channel-pages.example/rs/jtv/TV_SEZAM_BOR_SRB.html?attredirects=0&d=1"))
-        My.Computer.FileSystem.WriteAllText("C:\temp.html", u, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim u = MarkAsInternetZone(DownloadPage("http://channel-pages.example/rs/jtv/TV_SEZAM_BOR_SRB.html?attredirects=0&d=1"))
+        My.Computer.FileSystem.WriteAllText(TempPage, u, False)
+        Form4.WebBrowser1.Navigate(TempPage)
     End Sub
 
     Private Sub ToolStripMenuItem25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem25.Click
@@ -414,9 +414,9 @@ Partial Public Class Form1
 
         Form4.Show()
         Form4.Text = ("TV TUTIN : : SRB")
-        Dim u = MarkAsInternetZone(WebPage.DownloadString("http://channel-pages.example/rs/jtv/TV_TUTIN_SRB.html?attredirects=0&d=1"))
-        My.Computer.FileSystem.WriteAllText("C:\temp.html", u, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim u = MarkAsInternetZone(DownloadPage("http://channel-pages.example/rs/jtv/TV_TUTIN_SRB.html?attredirects=0&d=1"))
+        My.Computer.FileSystem.WriteAllText(TempPage, u, False)
+        Form4.WebBrowser1.Navigate(TempPage)
     End Sub
 
     Private Sub ToolStripMenuItem26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem26.Click
@@ -428,9 +428,9 @@ Partial Public Class Form1
 
         Form4.Show()
         Form4.Text = ("TV VLASOTINCE : : SRB")
-        Dim u = MarkAsInternetZone(WebPage.DownloadString("http://channel-pages.example/rs/jtv/TV_VLASOTINCE_SRB.html?attredirects=0&d=1"))
-        My.Computer.FileSystem.WriteAllText("C:\temp.html", u, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim u = MarkAsInternetZone(DownloadPage("http://channel-pages.example/rs/jtv/TV_VLASOTINCE_SRB.html?attredirects=0&d=1"))
+        My.Computer.FileSystem.WriteAllText(TempPage, u, False)
+        Form4.WebBrowser1.Navigate(TempPage)
     End Sub
 
     Private Sub ToolStripMenuItem27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem27.Click
@@ -443,9 +443,9 @@ Partial Public Class Form1
 
         Form4.Show()
         Form4.Text = ("TV ZAVICAJ : : SRB")
-        Dim u = MarkAsInternetZone(WebPage.DownloadString("http://channel-pages.example/rs/jtv/TV_ZAVICAJ_SRB.html?attredirects=0&d=1"))
-        My.Computer.FileSystem.WriteAllText("C:\temp.html", u, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim u = MarkAsInternetZone(DownloadPage("http://channel-pages.example/rs/jtv/TV_ZAVICAJ_SRB.html?attredirects=0&d=1"))
+        My.Computer.FileSystem.WriteAllText(TempPage, u, False)
+        Form4.WebBrowser1.Navigate(TempPage)
     End Sub
 
 #End Region
@@ -460,9 +460,9 @@ Partial Public Class Form1
 
         Form4.Show()
         Form4.Text = ("JTV NEWS - AL JAZEERA ENGLISH : : EXTRA")
-        Dim u = MarkAsInternetZone(WebPage.DownloadString("http://channel-pages.example/extra/jtv/AL_JAZEERA_ENGLISH.html?attredirects=0&d=1"))
-        My.Computer.FileSystem.WriteAllText("C:\temp.html", u, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim u = MarkAsInternetZone(DownloadPage("http://channel-pages.example/extra/jtv/AL_JAZEERA_ENGLISH.html?attredirects=0&d=1"))
+        My.Computer.FileSystem.WriteAllText(TempPage, u, False)
+        Form4.WebBrowser1.Navigate(TempPage)
 
     End Sub
 
@@ -474,9 +474,9 @@ Partial Public Class Form1
 
         Form4.Show()
         Form4.Text = ("JTV CARTOONS - CHANNEL 1 : : EXTRA")
-        Dim u = MarkAsInternetZone(WebPage.DownloadString("http://channel-pages.example/extra/jtv/ALL_CARTOONS.html?attredirects=0&d=1"))
-        My.Computer.FileSystem.WriteAllText("C:\temp.html", u, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim u = MarkAsInternetZone(DownloadPage("http://channel-pages.example/extra/jtv/ALL_CARTOONS.html?attredirects=0&d=1"))
+        My.Computer.FileSystem.WriteAllText(TempPage, u, False)
+        Form4.WebBrowser1.Navigate(TempPage)
 
     End Sub
 
@@ -488,9 +488,9 @@ Partial Public Class Form1
 
         Form4.Show()
         Form4.Text = ("JTV CARTOONS - CHANNEL 2 : : EXTRA")
-        Dim u = MarkAsInternetZone(WebPage.DownloadString("http://channel-pages.example/extra/jtv/ANIME_LOUNGE_USA.html?attredirects=0&d=1"))
-        My.Computer.FileSystem.WriteAllText("C:\temp.html", u, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim u = MarkAsInternetZone(DownloadPage("http://channel-pages.example/extra/jtv/ANIME_LOUNGE_USA.html?attredirects=0&d=1"))
+        My.Computer.FileSystem.WriteAllText(TempPage, u, False)
+        Form4.WebBrowser1.Navigate(TempPage)
 
     End Sub
 
@@ -502,9 +502,9 @@ Partial Public Class Form1
 
         Form4.Show()
         Form4.Text = ("JTV MOVIES - CHANNEL 1 : : EXTRA")
-        Dim u = MarkAsInternetZone(WebPage.DownloadString("http://channel-pages.example/extra/jtv/BG_ZONA_BULGARIA.html?attredirects=0&d=1"))
-        My.Computer.FileSystem.WriteAllText("C:\temp.html", u, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim u = MarkAsInternetZone(DownloadPage("http://channel-pages.example/extra/jtv/BG_ZONA_BULGARIA.html?attredirects=0&d=1"))
+        My.Computer.FileSystem.WriteAllText(TempPage, u, False)
+        Form4.WebBrowser1.Navigate(TempPage)
 
     End Sub
 
@@ -516,9 +516,9 @@ Partial Public Class Form1
 
         Form4.Show()
         Form4.Text = ("JTV CARTOONS - CHANNEL 3 : : EXTRA")
-        Dim u = MarkAsInternetZone(WebPage.DownloadString("http://channel-pages.example/extra/jtv/BOOKUS_CHANNEL_USA_ANIME.html?attredirects=0&d=1"))
-        My.Computer.FileSystem.WriteAllText("C:\temp.html", u, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim u = MarkAsInternetZone(DownloadPage("http://channel-pages.example/extra/jtv/BOOKUS_CHANNEL_USA_ANIME.html?attredirects=0&d=1"))
+        My.Computer.FileSystem.WriteAllText(TempPage, u, False)
+        Form4.WebBrowser1.Navigate(TempPage)
 
     End Sub
 

@@ -3,6 +3,19 @@ Imports System.Net
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>
+    ''' Downloads a web-page station's page. A failed request shows its error message and gives an
+    ''' empty page.
+    ''' </summary>
+    Private Function DownloadPage(ByVal address As String) As String
+        Try
+            Return WebPage.DownloadString(address)
+        Catch ex As WebException
+            MessageBox.Show(ex.Message)
+            Return ""
+        End Try
+    End Function
+
     'EXTRA
     Private Sub CHANNEL8ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CHANNEL8ToolStripMenuItem1.Click
         ' Closing the default Form4 instance discards the previous page window, so the Show call
@@ -20,15 +33,14 @@ Partial Public Class Form1
         Form4.Show()
         Form4.Text = "JTV CARTOONS - CHANNEL 8 : : EXTRA"
         ' This is a synchronous download on the UI thread, so the form stops responding until it
-        ' returns. A failed request throws WebException and no handler here catches it, so the
-        ' temp file is left unchanged.
-        Dim source As String = WebPage.DownloadString("http://media.example/extra/jtv/TOONAMI_LQ.html?attredirects=0&d=1")
+        ' returns. A failed request shows its error message, and an empty page is written.
+        Dim source As String = DownloadPage("http://media.example/extra/jtv/TOONAMI_LQ.html?attredirects=0&d=1")
         ' Append is False, so each EXTRA handler overwrites the same file. Only the page picked
         ' last exists on disk. The mark is written before the page text so it is the first line.
-        My.Computer.FileSystem.WriteAllText("C:\" & "temp.html", InternetZoneMark & source, False)
+        My.Computer.FileSystem.WriteAllText(TempPage, InternetZoneMark & source, False)
         ' This path must stay identical to the one written just above, or the browser shows a
         ' stale or missing page.
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Form4.WebBrowser1.Navigate(TempPage)
     End Sub
 
     ''' <summary>
@@ -42,9 +54,9 @@ Partial Public Class Form1
         Flash1.Movie = """"
         Form4.Show()
         Form4.Text = "JTV CARTOONS - CHANNEL 9 : : EXTRA"
-        Dim source As String = WebPage.DownloadString("http://media.example/extra/jtv/TOONAMI_USA.html?attredirects=0&d=1")
-        My.Computer.FileSystem.WriteAllText("C:\" & "temp.html", InternetZoneMark & source, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim source As String = DownloadPage("http://media.example/extra/jtv/TOONAMI_USA.html?attredirects=0&d=1")
+        My.Computer.FileSystem.WriteAllText(TempPage, InternetZoneMark & source, False)
+        Form4.WebBrowser1.Navigate(TempPage)
     End Sub
 
     Private Sub CHANNEL8ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CHANNEL8ToolStripMenuItem2.Click
@@ -54,9 +66,9 @@ Partial Public Class Form1
         Flash1.Movie = """"
         Form4.Show()
         Form4.Text = "JTV DOCUMENTARIES - CHANNEL 8 : : EXTRA"
-        Dim source As String = WebPage.DownloadString("http://media.example/extra/jtv/TRUTH_ALLIANCE_NETWORK_USA_DOCUMENTARY.html?attredirects=0&d=1")
-        My.Computer.FileSystem.WriteAllText("C:\" & "temp.html", InternetZoneMark & source, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim source As String = DownloadPage("http://media.example/extra/jtv/TRUTH_ALLIANCE_NETWORK_USA_DOCUMENTARY.html?attredirects=0&d=1")
+        My.Computer.FileSystem.WriteAllText(TempPage, InternetZoneMark & source, False)
+        Form4.WebBrowser1.Navigate(TempPage)
     End Sub
 
     Private Sub TVHIToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TVHIToolStripMenuItem.Click
@@ -66,9 +78,9 @@ Partial Public Class Form1
         Flash1.Movie = """"
         Form4.Show()
         Form4.Text = "JTV TV SHOWS - TVHI : : EXTRA"
-        Dim source As String = WebPage.DownloadString("http://media.example/extra/jtv/TVHI_USA_TV_SHOWS.html?attredirects=0&d=1")
-        My.Computer.FileSystem.WriteAllText("C:\" & "temp.html", InternetZoneMark & source, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim source As String = DownloadPage("http://media.example/extra/jtv/TVHI_USA_TV_SHOWS.html?attredirects=0&d=1")
+        My.Computer.FileSystem.WriteAllText(TempPage, InternetZoneMark & source, False)
+        Form4.WebBrowser1.Navigate(TempPage)
     End Sub
 
     Private Sub XFILESToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XFILESToolStripMenuItem.Click
@@ -78,9 +90,9 @@ Partial Public Class Form1
         Flash1.Movie = """"
         Form4.Show()
         Form4.Text = "JTV TV SHOWS - X-FILES : : EXTRA"
-        Dim source As String = WebPage.DownloadString("http://media.example/extra/jtv/X-FILES_TV_SHOW.html?attredirects=0&d=1")
-        My.Computer.FileSystem.WriteAllText("C:\" & "temp.html", InternetZoneMark & source, False)
-        Form4.WebBrowser1.Navigate("C:\temp.html")
+        Dim source As String = DownloadPage("http://media.example/extra/jtv/X-FILES_TV_SHOW.html?attredirects=0&d=1")
+        My.Computer.FileSystem.WriteAllText(TempPage, InternetZoneMark & source, False)
+        Form4.WebBrowser1.Navigate(TempPage)
     End Sub
 
     'DOCUMENTARIES

@@ -71,6 +71,20 @@ Public MustInherit Class ProgramTest
         timer.Start()
     End Sub
 
+    ''' <summary>Makes each click in turn, closing the message box it shows; returns how many were shown.</summary>
+    Protected Shared Function MessagesShownBy(ParamArray clicks() As Action) As Integer
+        Dim shown = 0
+        For Each click In clicks
+            AnswerWindow("MessageBoxForm",
+                Sub(box)
+                    shown += 1
+                    box.Close()
+                End Sub)
+            click()
+        Next
+        Return shown
+    End Function
+
     ''' <summary>The open window of this type, or Nothing.</summary>
     Protected Shared Function OpenWindow(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T)().FirstOrDefault()

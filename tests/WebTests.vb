@@ -20,17 +20,7 @@ Public Class WebTests
     <Fact>
     Public Sub AnUpdateCheckTheServerRefusesShowsItsErrorAndNoNotice()
         ServeWeb("nothing.example/here.txt", "")
-        Dim shown = 0
-        Dim closeMessage As Action(Of Form) =
-            Sub(box)
-                shown += 1
-                box.Close()
-            End Sub
-        AnswerWindow("MessageBoxForm", closeMessage)
-        Form.Button7.PerformClick()
-        AnswerWindow("MessageBoxForm", closeMessage)
-        Form.CheckForUpdatesToolStripMenuItem.PerformClick()
-        Assert.Equal(2, shown)
+        Assert.Equal(2, MessagesShownBy(AddressOf Form.Button7.PerformClick, AddressOf Form.CheckForUpdatesToolStripMenuItem.PerformClick))
         Assert.Null(OpenWindow(Of ZALSATRO.Dialog2)())
         Assert.Null(OpenWindow(Of ZALSATRO.Dialog3)())
     End Sub
@@ -38,13 +28,20 @@ Public Class WebTests
     <Fact>
     Public Sub AWebPageStationIsSavedAsInternetZoneAndOpenedInThePageWindow()
         ServeWeb("channel-pages.example/rs/jtv/B92_INFO_SRB.html", "<!DOCTYPE html>" & vbLf & "<html>B92</html>")
-        IO.Directory.CreateDirectory("C:")
         Form.wmp.URL = "http://streams.example/live.asx"
         Form.ToolStripMenuItem5.PerformClick()
         Assert.Equal("B92 INFO : : SRB", OpenWindow(Of ZALSATRO.Form4)().Text)
         Assert.Equal(WMPLib.WMPPlayState.wmppsStopped, Form.wmp.playState)
         Assert.Equal("EVVANO PLAYER V1.5", Form.Label2.Text)
-        Assert.Equal({"<!DOCTYPE html>", "<!-- saved from url=(0014)about:internet -->", "", "<html>B92</html>"}, IO.File.ReadAllLines("C:\temp.html"))
+        Assert.Equal({"<!DOCTYPE html>", "<!-- saved from url=(0014)about:internet -->", "", "<html>B92</html>"}, IO.File.ReadAllLines(IO.Path.Combine(IO.Path.GetTempPath(), "temp.html")))
+    End Sub
+
+    <Fact>
+    Public Sub AWebPageStationTheServerRefusesShowsItsErrorAndAnEmptyPage()
+        ServeWeb("nothing.example/here.txt", "")
+        Assert.Equal(2, MessagesShownBy(AddressOf Form.CHANNEL4ToolStripMenuItem.PerformClick, AddressOf Form.CHANNEL8ToolStripMenuItem1.PerformClick))
+        Assert.Equal("JTV CARTOONS - CHANNEL 8 : : EXTRA", OpenWindow(Of ZALSATRO.Form4)().Text)
+        Assert.Equal({"<!-- saved from url=(0014)about:internet -->"}, IO.File.ReadAllLines(IO.Path.Combine(IO.Path.GetTempPath(), "temp.html")))
     End Sub
 
     <Fact>
